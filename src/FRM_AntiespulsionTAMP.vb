@@ -1,4 +1,5 @@
 Imports DevComponents.DotNetBar
+Imports Word = Microsoft.Office.Interop.Word
 Imports System.ComponentModel
 
 Partial Public Class FRM_AntiespulsionTAMP
@@ -322,6 +323,59 @@ Partial Public Class FRM_AntiespulsionTAMP
 
         End If
 
+    End Sub
+
+    'GENERAZIONE DELLA RELAZIONE DI CALCOLO IN WORD
+    Private Sub BT_Relazione_Click(sender As Object, e As EventArgs)
+        Try
+            BarraCaricamentoRelazione.Show()
+            AvanzaBarra(10)
+
+            Dim oWord As Word.Application = CreateObject("Word.Application")
+            Dim oDoc As Word.Document = oWord.Documents.Add
+            AggiungiParagrafo(oDoc, "RELAZIONE DI CALCOLO - VERIFICA ANTIESPULSIONE TAMPONATURA")
+            AvanzaBarra(30)
+
+            AggiungiParagrafo(oDoc, "Dati di input")
+            AggiungiTabella(oDoc, {
+                {"Accelerazione massima su suolo rigido (ag)", TB_ag.Text, "g"},
+                {"Coeff. amplificazione stratigrafica (S)", TB_Ss.Text, ""},
+                {"Tipologia della costruzione", CB_TipCostr.Text, ""},
+                {"Altezza della costruzione (H)", TB_H.Text, "m"},
+                {"Periodo della costruzione (T1)", TB_T1.Text, "sec"},
+                {"Altezza pannello (h)", TB_hpann.Text, "m"},
+                {"Larghezza pannello (l)", TB_l.Text, "m"},
+                {"Spessore pannello (t)", TB_t.Text, "m"},
+                {"Distanza dal piano di fondazione (z)", TB_z.Text, "m"},
+                {"Peso specifico", TB_ps.Text, "kN/m³"},
+                {"Resistenza a compressione (fd)", TB_fd.Text, "MPa"},
+                {"Modulo elastico della muratura (Em)", TB_Em.Text, "MPa"}})
+            AvanzaBarra(60)
+
+            AggiungiParagrafo(oDoc, "Verifica a ribaltamento semplice")
+            AggiungiTabella(oDoc, {
+                {"Momento ribaltante (Msd)", GlobalVariables.Ms_global.ToString("N2"), "kN·m"},
+                {"Momento stabilizzante (Mrd)", GlobalVariables.Mr_global.ToString("N2"), "kN·m"}})
+            AggiungiParagrafo(oDoc, "Esito: " & LBL_EsitoRib.Text)
+            If LBL_InterventoRib.Visible Then AggiungiParagrafo(oDoc, LBL_InterventoRib.Text)
+            AvanzaBarra(80)
+
+            AggiungiParagrafo(oDoc, "Verifica a flessione orizzontale")
+            AggiungiTabella(oDoc, {
+                {"Momento sollecitante (Msd)", GlobalVariables.Msd_global.ToString("N2"), "kN·m"},
+                {"Momento resistente (Mrd)", GlobalVariables.Mrd_global.ToString("N2"), "kN·m"}})
+            AggiungiParagrafo(oDoc, "Esito: " & LBL_EsitoFless.Text)
+            If LBL_InterventoFless.Visible Then AggiungiParagrafo(oDoc, LBL_InterventoFless.Text)
+            AvanzaBarra(100)
+
+            BarraCaricamentoRelazione.Close()
+            oWord.Visible = True
+        Catch ex As Exception
+            BarraCaricamentoRelazione.Close()
+            MessageBoxEx.EnableGlass = False
+            MessageBoxEx.ButtonsDividerVisible = False
+            MessageBoxEx.Show("Impossibile generare la relazione.", "ATTENZIONE")
+        End Try
     End Sub
 
     'FUNZIONE PER IL CALCOLO DEL PERIODO

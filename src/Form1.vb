@@ -465,6 +465,62 @@ Public Class Form1
 
     End Sub
 
+    'Genera la relazione di calcolo in Word con i dati, i risultati e l'esito della verifica
+    Private Sub StampaRelBT_Click(sender As Object, e As EventArgs)
+        Try
+            BarraCaricamentoRelazione.Show()
+            AvanzaBarra(10)
+
+            oWord = CreateObject("Word.Application")
+            oDoc = oWord.Documents.Add
+            oPara = AggiungiParagrafo(oDoc, "RELAZIONE DI CALCOLO - VERIFICA ANTISFONDELLAMENTO SOLAIO")
+            AggiungiParagrafo(oDoc, "Tipologia solaio: " & CB_TipoSolaio.Text)
+            AvanzaBarra(30)
+
+            AggiungiParagrafo(oDoc, "Geometria solaio")
+            oTable = AggiungiTabella(oDoc, {
+                {"Luce solaio (L)", LsolTB.Text, "cm"},
+                {"Altezza solaio (H)", HsolTB.Text, "cm"},
+                {"Altezza soletta (Hsol)", HsoleTB.Text, "cm"},
+                {TxB_BaseTrave.Text.TrimEnd(":"c), btravTB.Text, "cm"},
+                {TxB_AltTrave.Text.TrimEnd(":"c), htravTB.Text, "cm"},
+                {TxB_IntTrave.Text.TrimEnd(":"c), iTravTB.Text, "cm"},
+                {TxB_NTrave.Text.TrimEnd(":"c), nTravTB.Text, "1/m"}})
+            AvanzaBarra(50)
+
+            AggiungiParagrafo(oDoc, "Analisi dei carichi non strutturali")
+            oTable = AggiungiTabella(oDoc, {
+                {"Laterizio c", cLatTB.Text, "cm"},
+                {"Laterizio a", aLatTB.Text, "cm"},
+                {"Laterizio b", bLatTB.Text, "cm"},
+                {"Laterizio peso specifico", psLatTB.Text, "kN/m³"},
+                {"Intonaco s", sIntTB.Text, "cm"},
+                {"Intonaco peso specifico", psIntTB.Text, "kN/m³"}})
+            AvanzaBarra(70)
+
+            AggiungiParagrafo(oDoc, "Tipologia di rinforzo")
+            oTable = AggiungiTabella(oDoc, {
+                {"Rete", ReteCB.Text, ""},
+                {"Connettori", ConnCB.Text, ""},
+                {"Malta", MaltaCB.Text, ""}})
+
+            AggiungiParagrafo(oDoc, "Risultati")
+            oTable = AggiungiTabella(oDoc, {
+                {"Massa sollecitante (Fsd)", FsdTB.Text, "kg"},
+                {"Forza resistente (Frd)", FrdTB.Text, "kg"},
+                {"Massa corrispondente", MassaCorr.ToString("N1"), "kg"},
+                {"Peso di sfondellamento", PesoSfond.ToString("N3"), "kN"}})
+            AggiungiParagrafo(oDoc, "Esito: " & VerLabel.Text)
+            AvanzaBarra(100)
+
+            BarraCaricamentoRelazione.Close()
+            oWord.Visible = True
+        Catch ex As Exception
+            BarraCaricamentoRelazione.Close()
+            MessageBox.Show("Impossibile generare la relazione.", "ATTENZIONE", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
     Private Sub SalvaConNomeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalvaConNomeToolStripMenuItem.Click
 
         Try
