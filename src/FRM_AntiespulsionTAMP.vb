@@ -807,6 +807,11 @@ Partial Public Class FRM_AntiespulsionTAMP
     End Sub
     '---------------------------
 
+    Private Sub EsciToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EsciToolStripMenuItem.Click
+        'Funzione Esci
+        Application.Exit()
+    End Sub
+
     Private Sub NuovoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NuovoToolStripMenuItem.Click
         Dim alltxbx(10) As DevComponents.DotNetBar.Controls.TextBoxX
         alltxbx(0) = TB_ag

@@ -112,7 +112,8 @@ Namespace Controls
     End Class
 
     ''' <summary>
-    ''' A group box, so its Text shows as its caption.
+    ''' A group box, so its Text shows as its caption. The controls added to it go into a panel that
+    ''' fills the area under the caption, where the designers place them.
     ''' </summary>
     Public Class GroupPanel
         Inherits GroupBox
@@ -122,6 +123,28 @@ Namespace Controls
         Public ReadOnly Property Style As New ElementStyle
         Public ReadOnly Property StyleMouseDown As New ElementStyle
         Public ReadOnly Property StyleMouseOver As New ElementStyle
+        Private ReadOnly Interno As New Panel With {.Dock = DockStyle.Fill}
+
+        Public Sub New()
+            Controls.Add(Interno)
+        End Sub
+
+        Protected Overrides Function CreateControlsInstance() As ControlCollection
+            Return New Figli(Me)
+        End Function
+
+        Private Class Figli
+            Inherits ControlCollection
+
+            Public Sub New(owner As GroupPanel)
+                MyBase.New(owner)
+            End Sub
+
+            Public Overrides Sub Add(value As Control)
+                Dim pannello = DirectCast(Owner, GroupPanel)
+                If value Is pannello.Interno Then MyBase.Add(value) Else pannello.Interno.Controls.Add(value)
+            End Sub
+        End Class
     End Class
 
     ''' <summary>
@@ -134,7 +157,7 @@ Namespace Controls
         Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
             e.DrawBackground()
             If e.Index >= 0 Then
-                TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter)
+                TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
             End If
             e.DrawFocusRectangle()
             MyBase.OnDrawItem(e)
