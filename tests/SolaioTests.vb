@@ -173,4 +173,19 @@ Public Class SolaioTests
         Dim f = Solaio()
         Assert.EndsWith(vbLf & "ATTENZIONE|Il file selezionato non è valido", Rispondi(Sub() f.ApriToolStripMenuItem.PerformClick(), file))
     End Sub
+
+    <Fact>
+    Public Sub EsciEChiudereLaFinestraChiudonoIlProgramma()
+        Dim motivi As New List(Of CloseReason)
+        For Each chiudi As Action(Of Form1) In {Sub(f As Form1) f.EsciToolStripMenuItem.PerformClick(), Sub(f As Form1) f.Close()}
+            Dim altra As New Form
+            altra.Show()
+            AddHandler altra.FormClosing, Sub(sender, e) motivi.Add(e.CloseReason)
+            chiudi(Solaio())
+            ' The quit that Application.Exit posts is taken here, so later dialogs in this thread still run.
+            Application.DoEvents()
+        Next
+        Assert.Equal(2, motivi.Count)
+        Assert.All(motivi, Sub(motivo) Assert.Equal(CloseReason.ApplicationExitCall, motivo))
+    End Sub
 End Class
