@@ -135,12 +135,22 @@ Public Class Form1
     End Sub
 
     Private Sub MinozaPB_Click(sender As Object, e As EventArgs) Handles MinozaPB.Click
-        Process.Start("https://www.reinforcement-vendor.example/")
+        ApriPagina("https://www.reinforcement-vendor.example/")
 
     End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
-        Process.Start("https://www.reinforcement-vendor.example/soluzioni/antisfondellamento-e-messa-in-sicurezza-solai/")
+        ApriPagina("https://www.reinforcement-vendor.example/soluzioni/antisfondellamento-e-messa-in-sicurezza-solai/")
+    End Sub
+
+    'Apre la pagina nel browser del sistema; Mono non apre un indirizzo tramite la shell, quindi su
+    'Linux lo passa a xdg-open
+    Private Sub ApriPagina(indirizzo As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", indirizzo)
+        Else
+            Process.Start(indirizzo)
+        End If
     End Sub
 
     Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click

@@ -188,4 +188,26 @@ Public Class SolaioTests
         Assert.Equal(2, motivi.Count)
         Assert.All(motivi, Sub(motivo) Assert.Equal(CloseReason.ApplicationExitCall, motivo))
     End Sub
+
+    <Fact>
+    Public Sub IlLogoEDUnaFiguraApronoLePagineDelFornitore()
+        Dim cartella = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(cartella)
+        Dim browser = Path.Combine(cartella, "browser")
+        IO.File.WriteAllText(browser, "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & cartella & "/aperte""" & vbLf)
+        Process.Start("chmod", "+x " & browser).WaitForExit()
+        Environment.SetEnvironmentVariable("BROWSER", browser)
+        Dim f = Solaio()
+        For Each figura In {f.MinozaPB, f.PictureBox2}
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(figura, {EventArgs.Empty})
+        Next
+        Dim aperte = Path.Combine(cartella, "aperte")
+        Dim attesa = Stopwatch.StartNew()
+        Do Until IO.File.Exists(aperte) AndAlso IO.File.ReadAllLines(aperte).Length = 2 OrElse attesa.ElapsedMilliseconds > 10000
+            Threading.Thread.Sleep(100)
+        Loop
+        Assert.Equal({"https://www.reinforcement-vendor.example/",
+                      "https://www.reinforcement-vendor.example/soluzioni/antisfondellamento-e-messa-in-sicurezza-solai/"},
+                     IO.File.ReadAllLines(aperte).OrderBy(Function(riga) riga.Length))
+    End Sub
 End Class
