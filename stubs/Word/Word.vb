@@ -6,26 +6,22 @@ Imports System.Collections.Generic
 <System.Runtime.InteropServices.ProgId("Word.Application")>
 Public Class Application
     Public ReadOnly Property Documents As New Documents
-    Private _visible As Boolean
 
-    Public Property Visible As Boolean
-        Get
-            Return _visible
-        End Get
+    ''' <summary>
+    ''' Showing Word shows its documents: their text goes to standard output.
+    ''' </summary>
+    Public WriteOnly Property Visible As Boolean
         Set(value As Boolean)
-            _visible = value
-            If value Then
-                For Each doc In Documents.Items
-                    Console.Out.Write(doc.Text)
-                Next
-                Console.Out.Flush()
-            End If
+            If Not value Then Return
+            For Each doc In Documents.Items
+                Console.Out.Write(doc.Text)
+            Next
+            Console.Out.Flush()
         End Set
     End Property
 
     Public Sub Quit()
         Documents.Items.Clear()
-        _visible = False
     End Sub
 End Class
 
