@@ -78,7 +78,7 @@ Public Class Form1
         ' Frd and FrdTB are left as they are.
         If CB_TipoSolaio.SelectedItem = "Laterocemento" Then
             Try
-                Dim readerR As New StreamReader(My.Application.Info.DirectoryPath & "\bin\system\resistenza.oly")
+                Using readerR As New StreamReader(My.Application.Info.DirectoryPath & "\bin\system\resistenza.oly")
                 Dim rowr As String = ""
                 Dim table As New ArrayList
 
@@ -101,14 +101,14 @@ Public Class Form1
                     campir = Nothing
                 Loop Until rowr Is Nothing
 
-                readerR.Close()
+                End Using
             Catch ex As Exception
 
             End Try
         ElseIf CB_TipoSolaio.SelectedItem = "Acciaio e Laterizio" Then
 
             Try
-                Dim readerR As New StreamReader(My.Application.Info.DirectoryPath & "\bin\system\resistenzaacc.oly")
+                Using readerR As New StreamReader(My.Application.Info.DirectoryPath & "\bin\system\resistenzaacc.oly")
                 Dim rowr As String = ""
                 Dim table As New ArrayList
 
@@ -126,7 +126,7 @@ Public Class Form1
                     campir = Nothing
                 Loop Until rowr Is Nothing
 
-                readerR.Close()
+                End Using
             Catch ex As Exception
 
             End Try
@@ -281,7 +281,7 @@ Public Class Form1
         'Legge Forza resistente da formfile
         If CB_TipoSolaio.SelectedItem = "Laterocemento" Then
             Try
-                Dim readerR As New StreamReader(My.Application.Info.DirectoryPath & "\bin\system\resistenza.oly")
+                Using readerR As New StreamReader(My.Application.Info.DirectoryPath & "\bin\system\resistenza.oly")
                 Dim rowr As String = ""
                 Dim table As New ArrayList
 
@@ -299,14 +299,14 @@ Public Class Form1
                     campir = Nothing
                 Loop Until rowr Is Nothing
 
-                readerR.Close()
+                End Using
             Catch ex As Exception
 
             End Try
         ElseIf CB_TipoSolaio.SelectedItem = "Acciaio e Laterizio" Then
 
             Try
-                Dim readerR As New StreamReader(My.Application.Info.DirectoryPath & "\bin\system\resistenzaacc.oly")
+                Using readerR As New StreamReader(My.Application.Info.DirectoryPath & "\bin\system\resistenzaacc.oly")
                 Dim rowr As String = ""
                 Dim table As New ArrayList
 
@@ -324,7 +324,7 @@ Public Class Form1
                     campir = Nothing
                 Loop Until rowr Is Nothing
 
-                readerR.Close()
+                End Using
             Catch ex As Exception
 
             End Try

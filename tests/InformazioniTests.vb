@@ -91,4 +91,20 @@ Public Class InformazioniTests
                              Rispondi(Sub() pannello.SaveBT.PerformClick()))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub IlPannelloSalvaDopoUnaCoppiaSenzaRigaNelSolaio()
+        SuiDatiDiSistema(
+            Sub(cartella)
+                Dim righe = IO.File.ReadAllLines(Path.Combine(cartella, "resistenza.oly"))
+                Dim solaio As New Form1
+                solaio.Show()
+                solaio.CB_TipoSolaio.SelectedItem = "Laterocemento"
+                Dim pannello As New Amministr
+                pannello.Show()
+
+                Assert.StartsWith("Salvataggio|", Rispondi(Sub() pannello.SaveBT.PerformClick(), DialogResult.No))
+                Assert.Equal(righe, IO.File.ReadAllLines(Path.Combine(cartella, "resistenza.oly")))
+            End Sub)
+    End Sub
 End Class
