@@ -483,12 +483,12 @@ Public Class Form1
 
             oWord = CreateObject("Word.Application")
             oDoc = oWord.Documents.Add
-            oPara = AggiungiParagrafo(oDoc, "RELAZIONE DI CALCOLO - VERIFICA ANTISFONDELLAMENTO SOLAIO")
+            AggiungiParagrafo(oDoc, "RELAZIONE DI CALCOLO - VERIFICA ANTISFONDELLAMENTO SOLAIO")
             AggiungiParagrafo(oDoc, "Tipologia solaio: " & CB_TipoSolaio.Text)
             AvanzaBarra(30)
 
             AggiungiParagrafo(oDoc, "Geometria solaio")
-            oTable = AggiungiTabella(oDoc, {
+            AggiungiTabella(oDoc, {
                 {"Luce solaio (L)", LsolTB.Text, "cm"},
                 {"Altezza solaio (H)", HsolTB.Text, "cm"},
                 {"Altezza soletta (Hsol)", HsoleTB.Text, "cm"},
@@ -499,7 +499,7 @@ Public Class Form1
             AvanzaBarra(50)
 
             AggiungiParagrafo(oDoc, "Analisi dei carichi non strutturali")
-            oTable = AggiungiTabella(oDoc, {
+            AggiungiTabella(oDoc, {
                 {"Laterizio c", cLatTB.Text, "cm"},
                 {"Laterizio a", aLatTB.Text, "cm"},
                 {"Laterizio b", bLatTB.Text, "cm"},
@@ -509,13 +509,13 @@ Public Class Form1
             AvanzaBarra(70)
 
             AggiungiParagrafo(oDoc, "Tipologia di rinforzo")
-            oTable = AggiungiTabella(oDoc, {
+            AggiungiTabella(oDoc, {
                 {"Rete", ReteCB.Text, ""},
                 {"Connettori", ConnCB.Text, ""},
                 {"Malta", MaltaCB.Text, ""}})
 
             AggiungiParagrafo(oDoc, "Risultati")
-            oTable = AggiungiTabella(oDoc, {
+            AggiungiTabella(oDoc, {
                 {"Massa sollecitante (Fsd)", FsdTB.Text, "kg"},
                 {"Forza resistente (Frd)", FrdTB.Text, "kg"},
                 {"Massa corrispondente", MassaCorr.ToString("N1"), "kg"},
