@@ -3,7 +3,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' What the tests need beside the forms: answering the program's modal dialogs, reading what it
-''' writes to standard output, and working on the data files with a way back.
+''' writes to standard output and its reports, and working on the data files with a way back.
 ''' </summary>
 Module Aiuto
 
@@ -62,6 +62,19 @@ Module Aiuto
             Console.SetOut(prima)
         End Try
         Return scritto.ToString
+    End Function
+
+    ''' <summary>
+    ''' What a report writes to standard output, once the wait window's bar has reached 100 before
+    ''' it closes.
+    ''' </summary>
+    Function TestoDellaRelazione(azione As Action) As String
+        Dim barra = PeltaTro.My.MyProject.Forms.BarraCaricamentoRelazione
+        Dim avanzamento = 0
+        AddHandler barra.FormClosed, Sub() avanzamento = barra.PBRelazione.Value
+        Dim relazione = Uscita(azione)
+        Xunit.Assert.Equal(100, avanzamento)
+        Return relazione
     End Function
 
     ''' <summary>

@@ -116,13 +116,8 @@ Public Class SolaioTests
         f.SolaioN1ToolStripMenuItem.PerformClick()
         f.MaltaCB.SelectedItem = "OLY GROUT WALL M15"
         f.CalcolaBT.PerformClick()
-        Dim barra = PeltaTro.My.MyProject.Forms.BarraCaricamentoRelazione
-        Dim avanzamento = 0
-        AddHandler barra.FormClosed, Sub() avanzamento = barra.PBRelazione.Value
+        Dim relazione = TestoDellaRelazione(Sub() f.StampaRelBT.PerformClick())
 
-        Dim relazione = Uscita(Sub() f.StampaRelBT.PerformClick())
-
-        Assert.Equal(100, avanzamento)
         For Each riga In {"Tipologia solaio: Laterocemento", "Luce solaio (L)" & vbTab & "450" & vbTab & "cm",
                           "Altezza solaio (H)" & vbTab & "24", "Altezza soletta (Hsol)" & vbTab & "4",
                           "Base travetti (b)" & vbTab & "10", "Altezza travetti (h)" & vbTab & "20",

@@ -114,13 +114,8 @@ Public Class TamponaturaTests
         Dim f = Tamponatura()
         f.EsempioN1ToolStripMenuItem.PerformClick()
         f.BT_Verifica.PerformClick()
-        Dim barra = PeltaTro.My.MyProject.Forms.BarraCaricamentoRelazione
-        Dim avanzamento = 0
-        AddHandler barra.FormClosed, Sub() avanzamento = barra.PBRelazione.Value
+        Dim relazione = TestoDellaRelazione(Sub() f.BT_Relazione.PerformClick())
 
-        Dim relazione = Uscita(Sub() f.BT_Relazione.PerformClick())
-
-        Assert.Equal(100, avanzamento)
         For Each riga In {"(ag)" & vbTab & "0,25" & vbTab & "g", "(S)" & vbTab & "1,2",
                           "Tipologia della costruzione" & vbTab & "Telaio in calcestruzzo armato",
                           "(H)" & vbTab & "12" & vbTab & "m", "(T1)" & vbTab & "0,48" & vbTab & "sec",
