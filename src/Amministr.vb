@@ -4,7 +4,7 @@ Imports System.Text
 Public Class Amministr
     Private Sub Amministr_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' If any file fails to open, the lists read before it stay filled and the later ones stay
-        ' empty.
+        ' empty, so saving is disabled: it would overwrite those files with the partial lists.
         Try
             Dim readmalte As New StreamReader(My.Application.Info.DirectoryPath & "\bin\system\malte.oly")
             Do Until readmalte.EndOfStream
@@ -26,6 +26,7 @@ Public Class Amministr
             readver.Close()
         Catch ex As Exception
             MessageBox.Show("Impossibile leggere i file del sistema. Contattare lo sviluppatore.", "ATTENZIONE", MessageBoxButtons.OK)
+            SaveBT.Enabled = False
         End Try
         Try
             ' Item(0) throws on an empty list, and the Catch swallows it, so an empty file just
@@ -75,15 +76,15 @@ Public Class Amministr
                 swres.WriteLine(elementRE.ToString)
             Next
             swres.Close()
+            Dim swVER As New StreamWriter(My.Application.Info.DirectoryPath & "\bin\system\version.oly")
+            swVER.WriteLine(VersTBAMM.Text)
+            swVER.Close()
             reply = MessageBox.Show("Per rendere effettive le modifiche è necessario riavviare l'applicazione. Riavviare adesso?", "Salvataggio", MessageBoxButtons.YesNo)
             If reply = DialogResult.Yes Then
                 Application.Restart()
             ElseIf reply = DialogResult.No Then
                 Me.Hide()
             End If
-            Dim swVER As New StreamWriter(My.Application.Info.DirectoryPath & "\bin\system\version.oly")
-            swVER.WriteLine(VersTBAMM.Text)
-            swVER.Close()
 
         Catch ex As Exception
             ' Any failure while saving is reported with this one message.

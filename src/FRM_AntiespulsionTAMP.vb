@@ -143,7 +143,7 @@ Partial Public Class FRM_AntiespulsionTAMP
                 Sa = ag * S * (1 + z / H) * ap
             ElseIf Ta >= (b * periodo) Then
                 ' Above b·T1 the result is again floored at ag·S.
-                Sa = Math.Max(ag * S * (1 + z / H) * (ap / (1 + (ap - 1) * (a - (Ta / (b * periodo))))), ag * S)
+                Sa = Math.Max(ag * S * (1 + z / H) * (ap / (1 + (ap - 1) * (1 - (Ta / (b * periodo))) ^ 2)), ag * S)
             End If
             Console.WriteLine("Sa: " & Sa)
 
@@ -223,7 +223,7 @@ Partial Public Class FRM_AntiespulsionTAMP
             yn0 = Nsd / (ac * qd * ab)
 
             'Calcolo del momento resistente a rottura
-            M0d = Nsd * (tmm / 2 - ab * (yn0 / 2)) / 1000000
+            M0d = Nsd * (tmm / 2 - ab * (yn0 / 2)) / 1000
 
             'RESISTENZA CON RINFORZO
             Dim Af As Double = 0.0597
@@ -241,10 +241,10 @@ Partial Public Class FRM_AntiespulsionTAMP
             Dim epsfd As Double = 0.85 * epsf1 / gammaf
 
             'Regione 1
-            Dim yn1 As Double = -(Ef * ec * Aft - Nsd + Math.Sqrt((Ef * ec * Aft - Nsd) ^ 2 + 3.4 * qd * 0.7 * Ef * ec * Aft * tmm)) / (1.7 * qd * 0.7)
+            Dim yn1 As Double = (-(Ef * ec * Aft - Nsd) + Math.Sqrt((Ef * ec * Aft - Nsd) ^ 2 + 3.4 * qd * 0.7 * Ef * ec * Aft * tmm)) / (1.7 * qd * 0.7)
             Dim Fc1 As Double = 0.85 * qd * 0.7 * yn1
             Dim Ff1 As Double = Ef * (ec / yn1) * (tmm - yn1) * Aft
-            Dim Mu1 As Double = Fc1 * (tmm / 2 - 0.7 * yn1 / 2) + Ff1 * (tmm / 2)
+            Dim Mu1 As Double = Fc1 * (tmm / 1000 / 2 - 0.7 * (yn1 / 1000) / 2) + Ff1 * (tmm / 1000 / 2)
             ' Mrd1 (and Mrd2 below) is the mean of the unreinforced M0d and the reinforced Mu.
             Dim Mrd1 As Double = M0d + 0.5 * (Mu1 - M0d)
 
@@ -259,15 +259,16 @@ Partial Public Class FRM_AntiespulsionTAMP
             Dim epsR2 As Double = epsfd * (yn2 / (tmm - yn2))
 
             Dim yn, Fm, MrdFless As Double
-            ' Region 2 is tested first and wins whenever epsR2 < epsfd. Region 1 applies only
-            ' otherwise. If neither test holds, MrdFless, Fm and yn stay 0, and the flexural check
-            ' fails for any positive MsdFless.
-            If epsR2 < epsfd Then
+            ' epsR2 is the masonry strain when the fibre reaches epsfd, epsR1 the fibre strain when
+            ' the masonry reaches ec. Region 2 is tested first and wins whenever epsR2 < ec. Region
+            ' 1 applies only otherwise. If neither test holds, MrdFless, Fm and yn stay 0, and the
+            ' flexural check fails for any positive MsdFless.
+            If epsR2 < ec Then
                 MrdFless = Mrd2
                 Fm = Fc2
                 yn = yn2
                 Console.WriteLine("ROTTURA REGIONE 2 - SOMMITA'")
-            ElseIf epsR1 < ec Then
+            ElseIf epsR1 < epsfd Then
                 MrdFless = Mrd1
                 Fm = Fc1
                 yn = yn1
@@ -395,15 +396,13 @@ Partial Public Class FRM_AntiespulsionTAMP
                 Ct = 0.05
             End If
 
+            ' With Auto off, a hand-typed period is left as it is. An empty H throws earlier, and
+            ' the catch leaves TB_T1 as it was.
             If CB_AutoT1.Checked = True Then
                 ' For a concrete frame with H 12 m: 0.075 × 12^0.75 ≈ 0.075 × 6.447 ≈ 0.48 s.
                 T1 = Ct * (altezza ^ (3 / 4))
+                TB_T1.Text = T1.ToString("N2")
             End If
-
-            ' With Auto off, T1 stays 0 and this writes zero over a hand-typed period, so changing
-            ' H or the type resets it. An empty H throws earlier, and the catch leaves TB_T1 as it
-            ' was.
-            TB_T1.Text = T1.ToString("N2")
 
         Catch ex As Exception
 
@@ -908,8 +907,7 @@ Partial Public Class FRM_AntiespulsionTAMP
                     Dim fullPath As String
                     fullPath = System.IO.Path.GetFullPath(Ofd.FileName)
                     Console.WriteLine(fullPath)
-                    ' Any failure while saving is caught with no message to the user.
-                    Dim myFile As New System.IO.StreamWriter(fullPath)
+                    Using myFile As New System.IO.StreamWriter(fullPath)
                     myFile.WriteLine(TB_ag.Text)
                     myFile.WriteLine(TB_Ss.Text)
                     ' SelectedItem is written as its text, which Open matches back against the
@@ -924,11 +922,13 @@ Partial Public Class FRM_AntiespulsionTAMP
                     myFile.WriteLine(TB_ps.Text)
                     myFile.WriteLine(TB_fd.Text)
                     myFile.WriteLine(TB_Em.Text)
-                    myFile.Close()
+                    End Using
                 End If
             End If
         Catch ex As Exception
-
+            MessageBoxEx.ButtonsDividerVisible = False
+            MessageBoxEx.EnableGlass = False
+            MessageBoxEx.Show("Impossibile salvare la configurazione.", "ATTENZIONE")
         End Try
     End Sub
 

@@ -384,8 +384,10 @@ Public Class Form1
         Try
 
             sIntTB.Text = Replace(sIntTB.Text, ".", ",")
+            cLatTB.Text = Replace(cLatTB.Text, ".", ",")
             bLatTB.Text = Replace(bLatTB.Text, ".", ",")
             psLatTB.Text = Replace(psLatTB.Text, ".", ",")
+            psIntTB.Text = Replace(psIntTB.Text, ".", ",")
             btravTB.Text = Replace(btravTB.Text, ".", ",")
             nTravTB.Text = Replace(nTravTB.Text, ".", ",")
             'Effettua la verifica
@@ -405,11 +407,10 @@ Public Class Form1
             ' cm at 18 gives (0.256 + 0.27) * 1000 / 9.81 / 2 = 26.8.
             mq = ((bfl * (Ts / 100) * (1 - Nt * (bt / 100))) + (fcd / (100) * bsw)) * 1000 / 9.81 * 1 / 2
 
-            ' Frd is read back from the displayed text, so the check uses the value rounded to one
-            ' decimal by ToString("N1"). For example, 123.46 is checked as 123.5. If the lookup
-            ' left "Errore" or the box is empty, the conversion throws and the catch shows the
-            ' empty-fields message.
-            Frd = Convert.ToDouble(FrdTB.Text)
+            ' The check uses Frd as the lookup read it from the table, not the displayed text rounded
+            ' to one decimal. If the lookup left "Errore" or the box is empty, this conversion throws
+            ' and the catch shows the empty-fields message.
+            Convert.ToDouble(FrdTB.Text)
             ' MassaCorr undoes the halving and PesoSfond turns it back into kN: 26.8 kg gives 53.6
             ' kg and about 0.526 kN. The check itself and FsdTB use mq, the halved value.
             MassaCorr = mq * 2
@@ -552,7 +553,7 @@ Public Class Form1
                     ' Muestra la ruta en la consola
                     System.Console.WriteLine(rutaarchivo)
 
-                    Dim writer As New StreamWriter(rutaarchivo)
+                    Using writer As New StreamWriter(rutaarchivo)
 
                     ' The line order is the file format, read back by position into Z(0) to Z(17).
                     ' LsolTB is written in slots 1 and 7, and the loader assigns both to LsolTB,
@@ -576,12 +577,15 @@ Public Class Form1
                     writer.WriteLine(ConnCB.SelectedItem)
                     writer.WriteLine(MaltaCB.SelectedItem)
 
-                    writer.Close()
+                    End Using
 
                 End If
             End If
 
         Catch ex As Exception
+            DevComponents.DotNetBar.MessageBoxEx.ButtonsDividerVisible = False
+            DevComponents.DotNetBar.MessageBoxEx.EnableGlass = False
+            DevComponents.DotNetBar.MessageBoxEx.Show("Impossibile salvare la configurazione.", "ATTENZIONE")
         End Try
     End Sub
 

@@ -13,6 +13,7 @@ Public Class InfoForm
         Dim Riga As String = ""
         ' Only the first line is shown as the version.
         Riga = FileVers.ReadLine
+        FileVers.Close()
         VersLabel.Text = Riga
     End Sub
 End Class

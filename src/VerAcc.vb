@@ -1,7 +1,7 @@
 Public Class VerAcc
 
     Private Sub AccBTN_Click(sender As Object, e As EventArgs) Handles AccBTN.Click
-        If PWDTB.Text = "668171" Then
+        If String.Equals(PWDTB.Text, Configuration.ConfigurationManager.AppSettings("PasswordAmministratore")) Then
             Amministr.Show()
             Me.Hide()
         Else

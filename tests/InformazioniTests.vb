@@ -89,6 +89,14 @@ Public Class InformazioniTests
                 pannello.Show()
                 Assert.Equal("Errore di sistema|Accesso negato. Eseguire l'applicazione come amministratore.",
                              Rispondi(Sub() pannello.SaveBT.PerformClick()))
+
+                ' With a table that cannot be read, saving would empty the tables read after it.
+                Directory.Delete(Path.Combine(cartella, "reti.oly"))
+                IO.File.Delete(Path.Combine(cartella, "malte.oly"))
+                Dim illeggibile As New Amministr
+                Assert.Equal("ATTENZIONE|Impossibile leggere i file del sistema. Contattare lo sviluppatore.", Rispondi(Sub() illeggibile.Show()))
+                Assert.Null(Rispondi(Sub() illeggibile.SaveBT.PerformClick()))
+                Assert.Equal(combo, IO.File.ReadAllLines(Path.Combine(cartella, "resistenza.oly")))
             End Sub)
     End Sub
 

@@ -72,6 +72,11 @@ Public Class SolaioTests
         f.htravTB.Text = "22"
         Assert.Equal("", f.VerLabel.Text)
         Assert.False(f.StampaRelBT.Enabled)
+
+        f.cLatTB.Text = "4.5"
+        f.psIntTB.Text = "18.5"
+        f.CalcolaBT.PerformClick()
+        Assert.Equal("28,8", f.FsdTB.Text)
     End Sub
 
     <Fact>

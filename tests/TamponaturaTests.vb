@@ -33,6 +33,10 @@ Public Class TamponaturaTests
         f.CB_AutoT1.Checked = False
         Assert.True(f.TB_T1.Enabled)
         Assert.Equal("", f.TB_T1.Text)
+        f.TB_T1.Text = "0,6"
+        f.TB_H.Text = "15"
+        f.CB_TipCostr.SelectedItem = "Telaio in acciaio"
+        Assert.Equal("0,6", f.TB_T1.Text)
     End Sub
 
     <Fact>
@@ -44,9 +48,15 @@ Public Class TamponaturaTests
         Assert.Equal(3.84, GlobalVariables.Mr_global, 9)
         Assert.Equal("VERIFICA NON SODDISFATTA", f.LBL_EsitoRib.Text)
         Assert.Equal("VERIFICA NON SODDISFATTA", f.LBL_EsitoFless.Text)
+        Assert.Equal(5.390924, GlobalVariables.Mrd_global, 6)
         Assert.True(f.LBL_InterventoRib.Visible)
         Assert.True(f.LBL_InterventoFless.Visible)
         Assert.True(f.BT_Relazione.Enabled)
+
+        ' With a weaker masonry the masonry reaches its limit strain before the fibre: region 1.
+        f.TB_fd.Text = "1"
+        f.BT_Verifica.PerformClick()
+        Assert.Equal(3.60621, GlobalVariables.Mrd_global, 5)
 
         f.TB_ag.Text = "0,3"
         Assert.False(f.LBL_EsitoRib.Visible)
@@ -63,11 +73,13 @@ Public Class TamponaturaTests
     End Sub
 
     ''' <summary>
-    ''' With these inputs the panel's period sits between a·T1 and b·T1 in each band, so Sa is
-    ''' ag·S·ap and Msd/Mrd is ap·ag·S·hpann/(2·t): ap 5 below 0,5 s, 4 from 0,5 s and 2,5 from 1 s.
-    ''' At 0,5 s Msd equals Mrd, and equality is satisfied.
+    ''' With these inputs the panel's period (0,44 s) sits between a·T1 and b·T1 in each band, so Sa
+    ''' is ag·S·ap and Msd/Mrd is ap·ag·S·hpann/(2·t): ap 5 below 0,5 s, 4 from 0,5 s and 2,5 from
+    ''' 1 s. At 0,5 s Msd equals Mrd, and equality is satisfied. At 0,2 s it is above b·T1, where
+    ''' the amplification falls off with the square of 1 - Ta/(b·T1).
     ''' </summary>
     <Theory>
+    <InlineData("0,2", 0.54393020809, "VERIFICA SODDISFATTA")>
     <InlineData("0,49", 1.25, "VERIFICA NON SODDISFATTA")>
     <InlineData("0,5", 1.0, "VERIFICA SODDISFATTA")>
     <InlineData("1", 0.625, "VERIFICA SODDISFATTA")>
@@ -139,6 +151,8 @@ Public Class TamponaturaTests
         Assert.Equal({"0,25", "1,2", "12", "0,48", "3", "4", "0,2", "6", "16", "2,5", "1000", "Telaio in calcestruzzo armato"}, Valori(f))
         Rispondi(Sub() f.SalvaConNomeToolStripMenuItem.PerformClick(), file)
         Assert.Equal(12, IO.File.ReadAllLines(file).Length)
+        Assert.EndsWith(vbLf & "ATTENZIONE|Impossibile salvare la configurazione.",
+                        Rispondi(Sub() f.SalvaConNomeToolStripMenuItem.PerformClick(), Path.Combine(file, "x.oly")))
 
         Dim letto = Tamponatura()
         letto.CB_TipCostr.SelectedItem = "Altra tipologia"
