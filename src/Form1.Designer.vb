@@ -90,14 +90,14 @@ Partial Class Form1
         Me.CalcolaBT = New DevComponents.DotNetBar.ButtonX()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RelazioneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NuovoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ApriToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SalvaConNomeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileDiEsempioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SolaioN1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SolaioN2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EsciToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RelazioneToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RelazioneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TerminiDiUtilizzoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InformazioniSuOLYSAFEAPPToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -750,7 +750,7 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.RelazioneToolStripMenuItem1, Me.InfoToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.RelazioneToolStripMenuItem, Me.InfoToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(818, 24)
@@ -759,16 +759,16 @@ Partial Class Form1
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RelazioneToolStripMenuItem, Me.ApriToolStripMenuItem, Me.SalvaConNomeToolStripMenuItem, Me.FileDiEsempioToolStripMenuItem, Me.EsciToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NuovoToolStripMenuItem, Me.ApriToolStripMenuItem, Me.SalvaConNomeToolStripMenuItem, Me.FileDiEsempioToolStripMenuItem, Me.EsciToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.FileToolStripMenuItem.Text = "File"
         '
-        'RelazioneToolStripMenuItem
+        'NuovoToolStripMenuItem
         '
-        Me.RelazioneToolStripMenuItem.Name = "RelazioneToolStripMenuItem"
-        Me.RelazioneToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
-        Me.RelazioneToolStripMenuItem.Text = "Nuovo"
+        Me.NuovoToolStripMenuItem.Name = "NuovoToolStripMenuItem"
+        Me.NuovoToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
+        Me.NuovoToolStripMenuItem.Text = "Nuovo"
         '
         'ApriToolStripMenuItem
         '
@@ -807,11 +807,11 @@ Partial Class Form1
         Me.EsciToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
         Me.EsciToolStripMenuItem.Text = "Esci"
         '
-        'RelazioneToolStripMenuItem1
+        'RelazioneToolStripMenuItem
         '
-        Me.RelazioneToolStripMenuItem1.Name = "RelazioneToolStripMenuItem1"
-        Me.RelazioneToolStripMenuItem1.Size = New System.Drawing.Size(69, 20)
-        Me.RelazioneToolStripMenuItem1.Text = "Relazione"
+        Me.RelazioneToolStripMenuItem.Name = "RelazioneToolStripMenuItem"
+        Me.RelazioneToolStripMenuItem.Size = New System.Drawing.Size(69, 20)
+        Me.RelazioneToolStripMenuItem.Text = "Relazione"
         '
         'InfoToolStripMenuItem
         '
@@ -1028,7 +1028,7 @@ Partial Class Form1
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents FileToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents InfoToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents RelazioneToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NuovoToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents InformazioniSuOLYSAFEAPPToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents TerminiDiUtilizzoToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents PictureBox1 As PictureBox
@@ -1045,7 +1045,7 @@ Partial Class Form1
     Friend WithEvents ApriToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents FileDiEsempioToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents SolaioN1ToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents RelazioneToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents RelazioneToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents CB_TipoSolaio As DevComponents.DotNetBar.Controls.ComboBoxEx
     Friend WithEvents Label2 As Label
     Friend WithEvents SolaioN2ToolStripMenuItem As ToolStripMenuItem

@@ -172,7 +172,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub RelazioneToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RelazioneToolStripMenuItem.Click
+    Private Sub NuovoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NuovoToolStripMenuItem.Click
         'Cancella i campi del form, funzione messa in forse 
         LsolTB.Text = ""
         HsolTB.Text = ""
@@ -720,7 +720,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub RelazioneToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles RelazioneToolStripMenuItem1.Click
+    Private Sub RelazioneToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RelazioneToolStripMenuItem.Click
         If StampaRelBT.Enabled Then
             ' Produces a report only when the button is enabled, that is after a passing check
             ' with no edit since.

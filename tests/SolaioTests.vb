@@ -91,7 +91,7 @@ Public Class SolaioTests
         Assert.Equal("VERIFICA NON SODDISFATTA", f.VerLabel.Text)
         Assert.Equal(Color.Red, f.VerLabel.ForeColor)
         Assert.False(f.StampaRelBT.Enabled)
-        Assert.Equal("", Uscita(Sub() f.RelazioneToolStripMenuItem1.PerformClick()))
+        Assert.Equal("", Uscita(Sub() f.RelazioneToolStripMenuItem.PerformClick()))
     End Sub
 
     <Fact>
@@ -142,7 +142,7 @@ Public Class SolaioTests
     Public Sub NuovoSvuotaGeometriaECarichi()
         Dim f = Solaio()
         f.SolaioN1ToolStripMenuItem.PerformClick()
-        f.RelazioneToolStripMenuItem.PerformClick()
+        f.NuovoToolStripMenuItem.PerformClick()
         Assert.All({f.LsolTB, f.HsolTB, f.HsoleTB, f.btravTB, f.htravTB, f.iTravTB, f.nTravTB, f.cLatTB, f.aLatTB,
                     f.bLatTB, f.psLatTB, f.psIntTB, f.sIntTB}, Sub(box) Assert.Equal("", box.Text))
         Assert.All({f.sLatTB, f.aIntTB, f.bIntTB, f.cIntTB}, Sub(box) Assert.Equal("-", box.Text))
