@@ -240,21 +240,17 @@ Public Class Form1
         VerLabel.Text = ""
     End Sub
 
-    ''' <summary>
-    ''' These three handlers cover cLatTB, aLatTB and bLatTB, and each name differs from the box in
-    ''' its Handles clause.
-    ''' </summary>
-    Private Sub aLatTB_TextChanged(sender As Object, e As EventArgs) Handles cLatTB.TextChanged
+    Private Sub cLatTB_TextChanged(sender As Object, e As EventArgs) Handles cLatTB.TextChanged
         StampaRelBT.Enabled = False
         VerLabel.Text = ""
     End Sub
 
-    Private Sub bLatTB_TextChanged(sender As Object, e As EventArgs) Handles aLatTB.TextChanged
+    Private Sub aLatTB_TextChanged(sender As Object, e As EventArgs) Handles aLatTB.TextChanged
         StampaRelBT.Enabled = False
         VerLabel.Text = ""
     End Sub
 
-    Private Sub cLatTB_TextChanged(sender As Object, e As EventArgs) Handles bLatTB.TextChanged
+    Private Sub bLatTB_TextChanged(sender As Object, e As EventArgs) Handles bLatTB.TextChanged
         StampaRelBT.Enabled = False
         VerLabel.Text = ""
     End Sub
