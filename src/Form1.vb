@@ -60,7 +60,7 @@ Public Class Form1
         MaltaCB.SelectedItem = MaltaCB.Items(0)
         ' Collapses the geometry box until a floor type is chosen;
         ' CB_TipoSolaio_SelectedIndexChanged expands it to 250.
-        GroupBox1.Size = New Point(275, 70)
+        GroupBox1.Size = New Size(275, 70)
         LSol.Visible = False
         LsolTB.Visible = False
         Label7.Visible = False
@@ -80,7 +80,6 @@ Public Class Form1
             Try
                 Using readerR As New StreamReader(My.Application.Info.DirectoryPath & "\bin\system\resistenza.oly")
                 Dim rowr As String = ""
-                Dim table As New ArrayList
 
                 ' Each table line is "rete|malta|value", and the first row whose two names match
                 ' the current selections sets Frd. When no row matches, ReadLine returns Nothing
@@ -110,7 +109,6 @@ Public Class Form1
             Try
                 Using readerR As New StreamReader(My.Application.Info.DirectoryPath & "\bin\system\resistenzaacc.oly")
                 Dim rowr As String = ""
-                Dim table As New ArrayList
 
                 Do
                     rowr = readerR.ReadLine
@@ -279,7 +277,6 @@ Public Class Form1
             Try
                 Using readerR As New StreamReader(My.Application.Info.DirectoryPath & "\bin\system\resistenza.oly")
                 Dim rowr As String = ""
-                Dim table As New ArrayList
 
                 Do
                     rowr = readerR.ReadLine
@@ -304,7 +301,6 @@ Public Class Form1
             Try
                 Using readerR As New StreamReader(My.Application.Info.DirectoryPath & "\bin\system\resistenzaacc.oly")
                 Dim rowr As String = ""
-                Dim table As New ArrayList
 
                 Do
                     rowr = readerR.ReadLine
@@ -375,7 +371,6 @@ Public Class Form1
     Dim Frd, MassaCorr, PesoSfond As Double
 
     Private Sub CalcolaBT_Click(sender As Object, e As EventArgs) Handles CalcolaBT.Click
-        Dim Fsd As Double
 
         Try
 
@@ -388,9 +383,9 @@ Public Class Form1
             nTravTB.Text = Replace(nTravTB.Text, ".", ",")
             'Effettua la verifica
             Dim Ts As Double = Convert.ToDouble(cLatTB.Text)
-            Dim bfl As Double = Convert.ToDouble(psLatTB.Text)
-            Dim bsw As Double = Convert.ToDouble(psIntTB.Text)
-            Dim fcd As Double = Convert.ToDouble(sIntTB.Text)
+            Dim psLat As Double = Convert.ToDouble(psLatTB.Text)
+            Dim psInt As Double = Convert.ToDouble(psIntTB.Text)
+            Dim sInt As Double = Convert.ToDouble(sIntTB.Text)
             Dim bt As Double = Convert.ToDouble(btravTB.Text)
             Dim Nt As Double = Convert.ToDouble(nTravTB.Text)
             Dim mq As Double
@@ -401,7 +396,7 @@ Public Class Form1
             ' plaster: thickness sIntTB (cm) times unit weight psIntTB. The sum is turned from kN
             ' into kg by *1000/9.81 and then halved. Example: 8, 4 cm, N 2, b 10 cm, plaster 1.5
             ' cm at 18 gives (0.256 + 0.27) * 1000 / 9.81 / 2 = 26.8.
-            mq = ((bfl * (Ts / 100) * (1 - Nt * (bt / 100))) + (fcd / (100) * bsw)) * 1000 / 9.81 * 1 / 2
+            mq = ((psLat * (Ts / 100) * (1 - Nt * (bt / 100))) + (sInt / 100 * psInt)) * 1000 / 9.81 / 2
 
             ' The check uses Frd as the lookup read it from the table, not the displayed text rounded
             ' to one decimal. If the lookup left "Errore" or the box is empty, this conversion throws
@@ -427,16 +422,14 @@ Public Class Form1
                 ' failure.
                 If MaltaCB.Text = "SISTEMA A SECCO" Then
 
-                    ' MessageBox.Show returns a DialogResult whose Yes value equals vbYes (6), so
-                    ' the comparison holds.
-                    Dim Responsemq As Integer = MessageBox.Show("ATTENZIONE la verifica risulta NON SODDISFATTA, è possibile aggiungere la malta per aumentare la forza resistente. Aggiungerla adesso?", "ATTENZIONE", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
-                    If Responsemq = vbYes Then
+                    Dim Responsemq As DialogResult = MessageBox.Show("ATTENZIONE la verifica risulta NON SODDISFATTA, è possibile aggiungere la malta per aumentare la forza resistente. Aggiungerla adesso?", "ATTENZIONE", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
+                    If Responsemq = DialogResult.Yes Then
                         ' Changing the mortar raises MaltaCB_SelectedIndexChanged before the lines
                         ' below run. That handler reloads Frd and FrdTB for the new pair, disables
                         ' the report button and clears VerLabel. The inputs are unchanged, so the
                         ' recomputed mq is the same and only Frd differs in the new comparison.
                         MaltaCB.SelectedItem = "OLY GROUT WALL M15"
-                        mq = ((bfl * (Ts / 100) * (1 - Nt * (bt / 100))) + (fcd / (100) * bsw)) * 1000 / 9.81 * 1 / 2
+                        mq = ((psLat * (Ts / 100) * (1 - Nt * (bt / 100))) + (sInt / 100 * psInt)) * 1000 / 9.81 / 2
                         MassaCorr = mq * 2
                         PesoSfond = MassaCorr * (9.81 / 1000)
                         FsdTB.Text = mq.ToString("N1")
@@ -454,7 +447,7 @@ Public Class Form1
                         End If
 
 
-                        If Responsemq = vbNo Then
+                        If Responsemq = DialogResult.No Then
                             MaltaCB.SelectedItem = "SISTEMA A SECCO"
                             VerLabel.Text = "VERIFICA NON SODDISFATTA"
                         End If
@@ -607,13 +600,13 @@ Public Class Form1
                     Dim nomeArchivo As String = System.IO.Path.GetFullPath(openfrom.FileName)
 
                     Dim reader As New System.IO.StreamReader(nomeArchivo)
-                    Dim llari As Integer
+                    Dim numeroRighe As Integer
                     '(1) Loop infinito hasta fin de archivo
                     Do While reader.Peek <> -1
                         linea = reader.ReadLine()
-                        ReDim Preserve Z(llari)
-                        Z(llari) = linea
-                        llari = llari + 1
+                        ReDim Preserve Z(numeroRighe)
+                        Z(numeroRighe) = linea
+                        numeroRighe = numeroRighe + 1
                     Loop
 
                     reader.Close()
@@ -674,13 +667,13 @@ Public Class Form1
             Dim nomeArchivo As String = My.Application.Info.DirectoryPath & "\bin\examples\Solaio1.oly"
 
             Dim reader As New System.IO.StreamReader(nomeArchivo)
-            Dim llari As Integer
+            Dim numeroRighe As Integer
             '(1) Loop infinito hasta fin de archivo
             Do While reader.Peek <> -1
                 linea = reader.ReadLine()
-                ReDim Preserve Z(llari)
-                Z(llari) = linea
-                llari = llari + 1
+                ReDim Preserve Z(numeroRighe)
+                Z(numeroRighe) = linea
+                numeroRighe = numeroRighe + 1
             Loop
 
             reader.Close()
@@ -747,7 +740,7 @@ Public Class Form1
             LsolTB.Visible = True
             LSol.Visible = True
             Label7.Visible = True
-            GroupBox1.Size = New Point(275, 250)
+            GroupBox1.Size = New Size(275, 250)
             TxB_AltTrave.Text = "Altezza travetti (h):"
             TxB_BaseTrave.Text = "Base travetti (b):"
             TxB_IntTrave.Text = "Interasse travetti (i):"
@@ -780,7 +773,7 @@ Public Class Form1
             LsolTB.Visible = True
             LSol.Visible = True
             Label7.Visible = True
-            GroupBox1.Size = New Point(275, 250)
+            GroupBox1.Size = New Size(275, 250)
             TxB_AltTrave.Text = "Altezza putrelle (h):"
             TxB_BaseTrave.Text = "Base putrelle (b):"
             TxB_IntTrave.Text = "Interasse putrelle (i):"
@@ -812,7 +805,7 @@ Public Class Form1
             LSol.Visible = False
             LsolTB.Visible = False
             Label7.Visible = False
-            GroupBox1.Size = New Point(275, 70)
+            GroupBox1.Size = New Size(275, 70)
         End If
 
     End Sub
@@ -832,13 +825,13 @@ Public Class Form1
             Dim nomeArchivo As String = My.Application.Info.DirectoryPath & "\bin\examples\Solaio2.oly"
 
             Dim reader As New System.IO.StreamReader(nomeArchivo)
-            Dim llari As Integer
+            Dim numeroRighe As Integer
             '(1) Loop infinito hasta fin de archivo
             Do While reader.Peek <> -1
                 linea = reader.ReadLine()
-                ReDim Preserve Z(llari)
-                Z(llari) = linea
-                llari = llari + 1
+                ReDim Preserve Z(numeroRighe)
+                Z(numeroRighe) = linea
+                numeroRighe = numeroRighe + 1
             Loop
 
             reader.Close()
