@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Text
 
 Public Class Amministr
     Private Sub Amministr_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -57,8 +56,7 @@ Public Class Amministr
 
     Private Sub SaveBT_Click(sender As Object, e As EventArgs) Handles SaveBT.Click
         Try
-            Dim reply As Integer
-            Dim filetosave As New StringBuilder
+            Dim reply As DialogResult
             ' Each file is overwritten whole, one item per line in list order, which is the format
             ' the load loop reads back.
             Dim swreti As New StreamWriter(My.Application.Info.DirectoryPath & "\bin\system\reti.oly")
@@ -113,8 +111,8 @@ Public Class Amministr
         ' The strength is stored with a comma as decimal separator, e.g. "12.5" becomes "12,5".
         ' The line format is mesh|mortar|strength, in that order, taken from the current
         ' selections.
-        Dim UsableCombo As String = Replace(ResComboTB.Text, ".", ",")
-        CMBattCB.Items.Add(RetiAMMCB.Text & "|" & MalteAMMCB.Text & "|" & UsableCombo)
+        Dim resistenzaCombo As String = Replace(ResComboTB.Text, ".", ",")
+        CMBattCB.Items.Add(RetiAMMCB.Text & "|" & MalteAMMCB.Text & "|" & resistenzaCombo)
         MessageBox.Show("Combo aggiunta correttamente!", "Info", MessageBoxButtons.OK)
     End Sub
 
@@ -126,7 +124,7 @@ Public Class Amministr
         End Try
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles VersTBAMM.TextChanged
+    Private Sub VersTBAMM_TextChanged(sender As Object, e As EventArgs) Handles VersTBAMM.TextChanged
 
     End Sub
 End Class
