@@ -8,11 +8,10 @@ Public Class InfoForm
     Private Sub InfoForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' A missing version file throws an exception while this window loads.
-        Dim Percorso As String = My.Application.Info.DirectoryPath + "\" + "bin\system\version.oly"
+        Dim Percorso As String = My.Application.Info.DirectoryPath & "\bin\system\version.oly"
         Dim FileVers As New StreamReader(Percorso)
-        Dim Riga As String = ""
         ' Only the first line is shown as the version.
-        Riga = FileVers.ReadLine
+        Dim Riga As String = FileVers.ReadLine
         FileVers.Close()
         VersLabel.Text = Riga
     End Sub
