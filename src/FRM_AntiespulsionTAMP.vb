@@ -210,9 +210,8 @@ Partial Public Class FRM_AntiespulsionTAMP
 
             Dim qd As Double = fd
             Dim ec As Double = 0.0035
-            ' The region 1 and region 2 formulas repeat 0.85 and 0.7 as literals instead of using
-            ' ac and ab. Changing these variables alone leaves the reinforced resistance
-            ' unchanged.
+            ' ac and ab serve the unreinforced section and both regions of the reinforced one. The
+            ' 3.4 and 1.7 in yn1 are 4·ac and 2·ac written out.
             Dim ac As Double = 0.85
             Dim ab As Double = 0.7
             Dim yn0, M0d As Double
@@ -241,18 +240,18 @@ Partial Public Class FRM_AntiespulsionTAMP
             Dim epsfd As Double = 0.85 * epsf1 / gammaf
 
             'Regione 1
-            Dim yn1 As Double = (-(Ef * ec * Aft - Nsd) + Math.Sqrt((Ef * ec * Aft - Nsd) ^ 2 + 3.4 * qd * 0.7 * Ef * ec * Aft * tmm)) / (1.7 * qd * 0.7)
-            Dim Fc1 As Double = 0.85 * qd * 0.7 * yn1
+            Dim yn1 As Double = (-(Ef * ec * Aft - Nsd) + Math.Sqrt((Ef * ec * Aft - Nsd) ^ 2 + 3.4 * qd * ab * Ef * ec * Aft * tmm)) / (1.7 * qd * ab)
+            Dim Fc1 As Double = ac * qd * ab * yn1
             Dim Ff1 As Double = Ef * (ec / yn1) * (tmm - yn1) * Aft
-            Dim Mu1 As Double = Fc1 * (tmm / 1000 / 2 - 0.7 * (yn1 / 1000) / 2) + Ff1 * (tmm / 1000 / 2)
+            Dim Mu1 As Double = Fc1 * (tmm / 1000 / 2 - ab * (yn1 / 1000) / 2) + Ff1 * (tmm / 1000 / 2)
             ' Mrd1 (and Mrd2 below) is the mean of the unreinforced M0d and the reinforced Mu.
             Dim Mrd1 As Double = M0d + 0.5 * (Mu1 - M0d)
 
             'Regione 2
-            Dim yn2 As Double = (Aft * Ef * epsfd + Nsd) / (0.85 * qd * 0.7)
-            Dim Fc2 As Double = 0.85 * qd * 0.7 * yn2
+            Dim yn2 As Double = (Aft * Ef * epsfd + Nsd) / (ac * qd * ab)
+            Dim Fc2 As Double = ac * qd * ab * yn2
             Dim Ff2 As Double = Aft * Ef * epsfd
-            Dim Mu2 As Double = Fc2 * (tmm / 1000 / 2 - 0.7 * (yn2 / 1000) / 2) + Ff2 * (tmm / 1000 / 2)
+            Dim Mu2 As Double = Fc2 * (tmm / 1000 / 2 - ab * (yn2 / 1000) / 2) + Ff2 * (tmm / 1000 / 2)
             Dim Mrd2 As Double = M0d + 0.5 * (Mu2 - M0d)
 
             Dim epsR1 As Double = ec * ((tmm - yn1) / yn1)
@@ -380,7 +379,7 @@ Partial Public Class FRM_AntiespulsionTAMP
     End Sub
 
     'FUNZIONE PER IL CALCOLO DEL PERIODO
-    Private Function CalcoloPeriodo()
+    Private Sub CalcoloPeriodo()
         Dim T1, altezza As Double
         Dim Ct As Double
         Try
@@ -407,7 +406,7 @@ Partial Public Class FRM_AntiespulsionTAMP
         Catch ex As Exception
 
         End Try
-    End Function
+    End Sub
 
     'CHECK PER IL CALCOLO DEL PERIODO
     Private Sub CB_AutoT1_CheckedChanged(sender As Object, e As EventArgs) Handles CB_AutoT1.CheckedChanged
@@ -898,14 +897,14 @@ Partial Public Class FRM_AntiespulsionTAMP
                 System.IO.Directory.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Minoza\Oly Safe\Salvataggi")
             End If
 
-            Dim Ofd As New SaveFileDialog
-            Ofd.Filter = "File di configurazione|*.oly"
-            Ofd.Title = "Salva configurazione"
-            Ofd.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Minoza\Oly Safe\Salvataggi"
-            If Ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
-                If Not Ofd.FileName = "" Then
+            Dim Sfd As New SaveFileDialog
+            Sfd.Filter = "File di configurazione|*.oly"
+            Sfd.Title = "Salva configurazione"
+            Sfd.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Minoza\Oly Safe\Salvataggi"
+            If Sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
+                If Not Sfd.FileName = "" Then
                     Dim fullPath As String
-                    fullPath = System.IO.Path.GetFullPath(Ofd.FileName)
+                    fullPath = System.IO.Path.GetFullPath(Sfd.FileName)
                     Console.WriteLine(fullPath)
                     Using myFile As New System.IO.StreamWriter(fullPath)
                     myFile.WriteLine(TB_ag.Text)
